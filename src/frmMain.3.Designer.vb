@@ -1,0 +1,53 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents A_cboAMPM_4 As System.Windows.Forms.ComboBox
+    Friend WithEvents A_lblAlarm_4 As System.Windows.Forms.LinkLabel
+    Friend WithEvents R_TimerUp_7 As System.Windows.Forms.Timer
+    Friend WithEvents A_optOff_4 As System.Windows.Forms.RadioButton
+    Friend WithEvents A_optOn_4 As System.Windows.Forms.RadioButton
+    Friend WithEvents A_txtMin_4 As System.Windows.Forms.TextBox
+    Friend WithEvents R_TimerUp_6 As System.Windows.Forms.Timer
+    Friend WithEvents A_lblHour_4 As System.Windows.Forms.Label
+    Friend WithEvents A_txtHour_4 As System.Windows.Forms.TextBox
+    Friend WithEvents A_lblMin_4 As System.Windows.Forms.Label
+    Friend WithEvents A_gbAlarm_5 As System.Windows.Forms.GroupBox
+    Friend WithEvents R_TimerBeep_7 As System.Windows.Forms.Timer
+    Friend WithEvents A_lblPost_5 As System.Windows.Forms.LinkLabel
+    Friend WithEvents A_lblAlert_5 As System.Windows.Forms.LinkLabel
+    Friend WithEvents A_lblNotify_5 As System.Windows.Forms.LinkLabel
+    Friend WithEvents R_TimerBeep_6 As System.Windows.Forms.Timer
+    Friend WithEvents A_cboAMPM_5 As System.Windows.Forms.ComboBox
+    Friend WithEvents A_lblAlarm_5 As System.Windows.Forms.LinkLabel
+    Friend WithEvents A_optOff_5 As System.Windows.Forms.RadioButton
+    Friend WithEvents A_cboAMPM_6 As System.Windows.Forms.ComboBox
+    Friend WithEvents A_optOn_5 As System.Windows.Forms.RadioButton
+    Friend WithEvents A_txtMin_5 As System.Windows.Forms.TextBox
+    Friend WithEvents A_lblHour_5 As System.Windows.Forms.Label
+    Friend WithEvents A_txtHour_5 As System.Windows.Forms.TextBox
+    Friend WithEvents A_cboAMPM_7 As System.Windows.Forms.ComboBox
+    Friend WithEvents A_lblMin_5 As System.Windows.Forms.Label
+    Friend WithEvents A_Timer_2 As System.Windows.Forms.Timer
+    Friend WithEvents A_Timer_3 As System.Windows.Forms.Timer
+    Friend WithEvents R_lblAlert_6 As System.Windows.Forms.LinkLabel
+    Friend WithEvents A_Timer_4 As System.Windows.Forms.Timer
+    Friend WithEvents A_Timer_5 As System.Windows.Forms.Timer
+    Friend WithEvents A_TimerPost_2 As System.Windows.Forms.Timer
+    Friend WithEvents R_optOn_6 As System.Windows.Forms.RadioButton
+    Friend WithEvents A_TimerPost_3 As System.Windows.Forms.Timer
+    Friend WithEvents A_TimerPost_4 As System.Windows.Forms.Timer
+    Friend WithEvents A_TimerPost_5 As System.Windows.Forms.Timer
+    Friend WithEvents A_TimerUp_2 As System.Windows.Forms.Timer
+    Friend WithEvents R_optOff_6 As System.Windows.Forms.RadioButton
+    Friend WithEvents A_TimerUp_3 As System.Windows.Forms.Timer
+    Friend WithEvents A_TimerUp_4 As System.Windows.Forms.Timer
+    Friend WithEvents A_TimerUp_5 As System.Windows.Forms.Timer
+    Friend WithEvents R_lblReminder_6 As System.Windows.Forms.LinkLabel
+    Friend WithEvents A_TimerBeep_2 As System.Windows.Forms.Timer
+    Friend WithEvents A_TimerBeep_3 As System.Windows.Forms.Timer
+    Friend WithEvents A_TimerBeep_4 As System.Windows.Forms.Timer
+    Friend WithEvents R_lblNotes_6 As System.Windows.Forms.LinkLabel
+    Friend WithEvents A_TimerBeep_5 As System.Windows.Forms.Timer
+    Friend WithEvents A_TimerDelay_2 As System.Windows.Forms.Timer
+    Friend WithEvents A_TimerDelay_3 As System.Windows.Forms.Timer
+End Class

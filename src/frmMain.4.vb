@@ -1,0 +1,8 @@
+Option Strict Off
+Option Explicit On
+Imports VB = Microsoft.VisualBasic
+Partial Public Class frmMain
+	Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+#End Region 
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class frmMain_Free
+    Inherits Form
+
+End Class
