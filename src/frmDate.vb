@@ -271,7 +271,7 @@ Public Class frmDate
         Dim s_DateComb As String = lstDate.Text
         Dim b_SaveButton As Boolean = True
         If s_DateComb <> "<Default>" Then
-            If IsEmpty(s_DateName) = True Then
+            If mString.IsEmpty(s_DateName) = True Then
                 b_SaveButton = False
             End If
             ' Names starting with "<" or "!" are blocked so a profile cannot take the form of
@@ -290,10 +290,10 @@ Public Class frmDate
         Dim v_Index As Object
         ' A blank name falls back to the selected list entry, so "<Default>", whose name box is
         ' blanked, saves under its own name.
-        If IsEmpty(s_DateName) = True Then
+        If mString.IsEmpty(s_DateName) = True Then
             s_DateName = lstDate.SelectedItem
         End If
-        If IsEmpty(s_DateName) = True Then
+        If mString.IsEmpty(s_DateName) = True Then
             MsgBox("Please enter a valid date name!", MsgBoxStyle.Critical, "Error!")
             HighlightText(txtDate)
             Exit Sub

@@ -13,7 +13,7 @@ Public Class frmDate_Date
             Dim li_ReminderNumber As Integer = R_gi_ReminderNumber
 
             cboMonth.Items.Clear()
-            mCombobox.PopulateWithMonths(cboMonth)
+            mListbox.PopulateWithMonths(cboMonth)
             mCombobox.PopulateWithNumerics(cboDay, 1, mDateTime.DaysInMonth(mDateTime.SystemMonth(False)), True)
             mCombobox.PopulateWithNumerics(cboYear, mDateTime.SystemYear(), mDateTime.SystemYear() + 100, True)
 

@@ -335,6 +335,20 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
+    ''' Runs only in a timed session. Each tick is one second; at gi_TrialSeconds the session ends
+    ''' and the form closes, after which Main opens frmMain_Free.
+    ''' </summary>
+    Private Sub TimedVersion_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TimedVersion.Tick
+        i_TimedSeconds += 1
+        If i_TimedSeconds >= gi_TrialSeconds Then
+            ' Stopped before closing, because frmMain_Closing refuses to close while it runs.
+            TimedVersion.Enabled = False
+            MsgBox("The timed session of Countdown PRO is over. The Free version will open now.", MsgBoxStyle.Information, "Timed Version")
+            Me.Close()
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Each numbered control has its own handler that only forwards its index to a shared routine.
     ''' Indices 1 to 7 are wired here, so another entry needs its own set of handlers.
     ''' </summary>
@@ -568,6 +582,125 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub A_TimerBeep_A_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles A_TimerBeep_1.Tick, A_TimerBeep_7.Tick, A_TimerBeep_6.Tick, A_TimerBeep_2.Tick, A_TimerBeep_3.Tick, A_TimerBeep_4.Tick, A_TimerBeep_5.Tick
         Beep()
+    End Sub
+
+    Private Sub R_Timer_1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles R_Timer_1.Tick
+        R_Timer_Tick(1)
+    End Sub
+
+    Private Sub R_Timer_2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles R_Timer_2.Tick
+        R_Timer_Tick(2)
+    End Sub
+
+    Private Sub R_Timer_3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles R_Timer_3.Tick
+        R_Timer_Tick(3)
+    End Sub
+
+    Private Sub R_Timer_4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles R_Timer_4.Tick
+        R_Timer_Tick(4)
+    End Sub
+
+    Private Sub R_Timer_5_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles R_Timer_5.Tick
+        R_Timer_Tick(5)
+    End Sub
+
+    Private Sub R_Timer_6_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles R_Timer_6.Tick
+        R_Timer_Tick(6)
+    End Sub
+
+    Private Sub R_Timer_7_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles R_Timer_7.Tick
+        R_Timer_Tick(7)
+    End Sub
+
+    Private Sub R_TimerUp_1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles R_TimerUp_1.Tick
+        R_TimerUp_Tick(1)
+    End Sub
+
+    Private Sub R_TimerUp_2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles R_TimerUp_2.Tick
+        R_TimerUp_Tick(2)
+    End Sub
+
+    Private Sub R_TimerUp_3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles R_TimerUp_3.Tick
+        R_TimerUp_Tick(3)
+    End Sub
+
+    Private Sub R_TimerUp_4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles R_TimerUp_4.Tick
+        R_TimerUp_Tick(4)
+    End Sub
+
+    Private Sub R_TimerUp_5_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles R_TimerUp_5.Tick
+        R_TimerUp_Tick(5)
+    End Sub
+
+    Private Sub R_TimerUp_6_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles R_TimerUp_6.Tick
+        R_TimerUp_Tick(6)
+    End Sub
+
+    Private Sub R_TimerUp_7_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles R_TimerUp_7.Tick
+        R_TimerUp_Tick(7)
+    End Sub
+
+    ''' <summary>
+    ''' Like A_TimerBeep_A_Tick: one handler serves all seven reminder beep timers.
+    ''' </summary>
+    Private Sub R_TimerBeep_A_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles R_TimerBeep_1.Tick, R_TimerBeep_2.Tick, R_TimerBeep_3.Tick, R_TimerBeep_4.Tick, R_TimerBeep_5.Tick, R_TimerBeep_6.Tick, R_TimerBeep_7.Tick
+        Beep()
+    End Sub
+
+    Private Sub R_lblAlert_1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles R_lblAlert_1.LinkClicked
+        R_lblAlert_LinkClicked(1)
+    End Sub
+
+    Private Sub R_lblAlert_2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles R_lblAlert_2.LinkClicked
+        R_lblAlert_LinkClicked(2)
+    End Sub
+
+    Private Sub R_lblAlert_3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles R_lblAlert_3.LinkClicked
+        R_lblAlert_LinkClicked(3)
+    End Sub
+
+    Private Sub R_lblAlert_4_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles R_lblAlert_4.LinkClicked
+        R_lblAlert_LinkClicked(4)
+    End Sub
+
+    Private Sub R_lblAlert_5_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles R_lblAlert_5.LinkClicked
+        R_lblAlert_LinkClicked(5)
+    End Sub
+
+    Private Sub R_lblAlert_6_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles R_lblAlert_6.LinkClicked
+        R_lblAlert_LinkClicked(6)
+    End Sub
+
+    Private Sub R_lblAlert_7_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles R_lblAlert_7.LinkClicked
+        R_lblAlert_LinkClicked(7)
+    End Sub
+
+    Private Sub R_lblReset_1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles R_lblReset_1.LinkClicked
+        R_lblReset_LinkClicked(1)
+    End Sub
+
+    Private Sub R_lblReset_2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles R_lblReset_2.LinkClicked
+        R_lblReset_LinkClicked(2)
+    End Sub
+
+    Private Sub R_lblReset_3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles R_lblReset_3.LinkClicked
+        R_lblReset_LinkClicked(3)
+    End Sub
+
+    Private Sub R_lblReset_4_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles R_lblReset_4.LinkClicked
+        R_lblReset_LinkClicked(4)
+    End Sub
+
+    Private Sub R_lblReset_5_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles R_lblReset_5.LinkClicked
+        R_lblReset_LinkClicked(5)
+    End Sub
+
+    Private Sub R_lblReset_6_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles R_lblReset_6.LinkClicked
+        R_lblReset_LinkClicked(6)
+    End Sub
+
+    Private Sub R_lblReset_7_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles R_lblReset_7.LinkClicked
+        R_lblReset_LinkClicked(7)
     End Sub
 
 #Region " Alarm and Timer production Code "

@@ -51,6 +51,21 @@ Partial Public Class frmMain
         Me.Opacity = cboOpacity.Value / 100
     End Sub
 
+    'cboTimers
+    Private Sub cboTimers_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboTimers.ValueChanged
+        Dim i As Int32
+        ' The designer sets Value before the form loads, when no control can be found yet.
+        If gb_BeforeMainFormLoad = True Then Exit Sub
+        ' Counters 1 to Value are shown on all three tabs and the others are hidden. For example, 3
+        ' shows timers, alarms and reminders 1 to 3.
+        For i = 1 To gi_MaxCounters
+            FindControl("T_gbTimer_" & i).Visible = (i <= cboTimers.Value)
+            FindControl("chkTimer_" & i).Visible = (i <= cboTimers.Value)
+            FindControl("A_gbAlarm_" & i).Visible = (i <= cboTimers.Value)
+            FindControl("R_gbReminder_" & i).Visible = (i <= cboTimers.Value)
+        Next i
+    End Sub
+
     'lblSettings
     Private Sub lblSettings_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles lblSettings.LinkClicked
         Dim bTrue As Boolean = True
@@ -70,6 +85,59 @@ Partial Public Class frmMain
         ' This only turns the screenshot timer on; choosing another mode does not turn it off
         ' here.
         If gi_ScreenShotData = ScreenShotS.Save60Seconds Then TimerScreenShot.Enabled = True
+    End Sub
+
+    'TimerScreenShot
+    Private Sub TimerScreenShot_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TimerScreenShot.Tick
+        ' The timer is enabled from the start and is never turned off, so the setting decides here.
+        If gi_ScreenShotData = ScreenShotS.Save60Seconds Then SaveScreenshots()
+    End Sub
+
+    'cmdQuick
+    Private Sub cmdQuick_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdQuick.Click
+        ' The timer, alarm and reminder name links open frmName_Quick while this is True.
+        gb_QuickEdit = True
+        cmdQuick.BackColor = Color.Yellow
+        cmdProfiles.BackColor = SystemColors.Control
+    End Sub
+
+    'cmdProfiles
+    Private Sub cmdProfiles_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdProfiles.Click
+        ' The name links open the profile forms (frmTimer, frmAlarm, frmDate) while this is False.
+        gb_QuickEdit = False
+        cmdProfiles.BackColor = Color.Yellow
+        cmdQuick.BackColor = SystemColors.Control
+    End Sub
+
+    'lblSounds
+    Private Sub lblSounds_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles lblSounds.LinkClicked
+        ' Dropped while the dialog is open so the main window cannot sit above it.
+        Me.TopMost = False
+        With New frmSounds
+            .ShowDialog()
+        End With
+        Me.TopMost = gb_TopMost
+    End Sub
+
+    'lblAbout
+    Private Sub lblAbout_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles lblAbout.LinkClicked
+        Me.TopMost = False
+        With New frmAbout
+            .ShowDialog()
+        End With
+        Me.TopMost = gb_TopMost
+    End Sub
+
+    'lblHelp
+    Private Sub lblHelp_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles lblHelp.LinkClicked
+        mBrowser._Open("http://countdown.example/pro2/help.asp")
+    End Sub
+
+    'T_lblFree, A_lblFree, R_lblFree
+    Private Sub lblFree_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles T_lblFree.LinkClicked, A_lblFree.LinkClicked, R_lblFree.LinkClicked
+        ' Main opens frmMain_Free once this form has closed.
+        gb_FromPROShowFree = True
+        Me.Close()
     End Sub
 
     'Save Screenshot

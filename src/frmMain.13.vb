@@ -478,6 +478,12 @@ Partial Public Class frmMain
 
     End Sub
 
+    Private Sub lblSelectAll_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblSelectAll.Click
+        '' The label ticks or clears the box it labels, as a click on the box would
+        chkTimer_All.Checked = Not chkTimer_All.Checked
+
+    End Sub
+
 #End Region
 
 #Region " Save "

@@ -749,6 +749,158 @@ Partial Public Class frmMain
 
     End Sub
 
+    Private Sub R_optOff_A_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles R_optOff_1.CheckedChanged, R_optOff_2.CheckedChanged, R_optOff_3.CheckedChanged, R_optOff_4.CheckedChanged, R_optOff_5.CheckedChanged, R_optOff_6.CheckedChanged, R_optOff_7.CheckedChanged
+
+        ' Radio buttons set while the form loads do not count as user changes.
+        If gb_MainFormLoad = True Then Return
+
+        R_optOff_CheckedChanged(R_gi_ReminderNumber)
+
+    End Sub
+
+    Private Sub R_optOn_CheckedChanged(ByVal iTimer As Integer)
+
+        'Turn "On" a particular reminder: its date and time are checked on every R_Timer tick
+        o_R_Timer(iTimer).Enabled = True
+
+    End Sub
+
+    Private Sub R_optOff_CheckedChanged(ByVal iTimer As Integer)
+
+        'Turn "Off" a particular reminder
+        o_R_Timer(iTimer).Enabled = False
+
+    End Sub
+
+    Private Sub R_lblAlert_LinkClicked(ByVal iTimer As Integer)
+
+        ' Turn off a sounding reminder and show it as sounded, as frmMain_Load does: only the
+        ' reset link and the disabled name
+
+        Dim sName As String 'NAME Reminder Label
+        Dim sResetTimer As String 'Reminder Reset Label
+        Dim sNotify As String 'Alert Message Label
+        Dim ctlName As Object 'NAME Reminder Label Object
+        Dim ctlResetTimer As Object 'Reminder Reset Label Object
+        Dim ctlNotify As Object 'Alert Message Label Object
+
+        sName = "R_lblReminder_" & System.Convert.ToString(iTimer)
+        sResetTimer = "R_lblReset_" & System.Convert.ToString(iTimer)
+        sNotify = "R_lblAlert_" & System.Convert.ToString(iTimer)
+        ctlName = FindControl(sName)
+        ctlResetTimer = FindControl(sResetTimer)
+        ctlNotify = FindControl(sNotify)
+
+        o_R_TimerUp(iTimer).Enabled = False
+        o_R_TimerBeep(iTimer).Enabled = False
+
+        ctlNotify.Visible = False
+        ctlResetTimer.Visible = True
+        ctlName.Visible = True
+        ctlName.Enabled = False
+
+        ' Only reminders 1 to 7 have a wave. Any other number stops no sound.
+        Select Case iTimer
+            Case 1
+                R_PlayWave_1.StopPlay()
+            Case 2
+                R_PlayWave_2.StopPlay()
+            Case 3
+                R_PlayWave_3.StopPlay()
+            Case 4
+                R_PlayWave_4.StopPlay()
+            Case 5
+                R_PlayWave_5.StopPlay()
+            Case 6
+                R_PlayWave_6.StopPlay()
+            Case 7
+                R_PlayWave_7.StopPlay()
+        End Select
+
+        ' Saved with the screenshot, so the next start shows it as sounded too and R_Timer_Tick
+        ' does not set it off again.
+        SS_DTAD(iTimer).Sounded = "True"
+
+    End Sub
+
+    Private Sub R_lblReset_LinkClicked(ByVal iTimer As Integer)
+
+        ' Show a sounded reminder's date, time, notes and options again
+
+        Dim sName As String 'NAME Reminder Label
+        Dim sDate As String 'DATE Month/Day/Year Label
+        Dim sTime As String 'TIME Hour/Minute/AMPM Label
+        Dim sNotesLabel As String 'NOTES Label
+        Dim sNotes As String 'NOTES Textbox
+        Dim sOpt1 As String 'ON AlarmPanel/ReminderPanel OptionButton
+        Dim sOpt2 As String 'OFF AlarmPanel/ReminderPanel OptionButton
+        Dim sResetTimer As String 'Reminder Reset Label
+        Dim ctlName As Object 'NAME Reminder Label Object
+        Dim ctlDate As Object 'DATE Month/Day/Year Label Object
+        Dim ctlTime As Object 'TIME Hour/Minute/AMPM Label Object
+        Dim ctlNotesLabel As Object 'NOTES Label Object
+        Dim ctlNotes As Object 'NOTES Textbox Object
+        Dim ctlOpt1 As Object 'ON AlarmPanel/ReminderPanel OptionButton Object
+        Dim ctlOpt2 As Object 'OFF AlarmPanel/ReminderPanel OptionButton Object
+        Dim ctlResetTimer As Object 'Reminder Reset Label Object
+
+        sName = "R_lblReminder_" & System.Convert.ToString(iTimer)
+        sDate = "R_lblDate_" & System.Convert.ToString(iTimer)
+        sTime = "R_lblTime_" & System.Convert.ToString(iTimer)
+        sNotesLabel = "R_lblNotes_" & System.Convert.ToString(iTimer)
+        sNotes = "R_txtNotes_" & System.Convert.ToString(iTimer)
+        sOpt1 = "R_optOn_" & System.Convert.ToString(iTimer)
+        sOpt2 = "R_optOff_" & System.Convert.ToString(iTimer)
+        sResetTimer = "R_lblReset_" & System.Convert.ToString(iTimer)
+        ctlName = FindControl(sName)
+        ctlDate = FindControl(sDate)
+        ctlTime = FindControl(sTime)
+        ctlNotesLabel = FindControl(sNotesLabel)
+        ctlNotes = FindControl(sNotes)
+        ctlOpt1 = FindControl(sOpt1)
+        ctlOpt2 = FindControl(sOpt2)
+        ctlResetTimer = FindControl(sResetTimer)
+
+        ' The check stays off: it starts again only when the reminder is switched On.
+        SS_DTAD(iTimer).Sounded = "False"
+
+        ctlResetTimer.Visible = False
+        ctlDate.Visible = True
+        ctlTime.Visible = True
+        ctlNotesLabel.Visible = True
+        ctlNotes.Visible = True
+        ctlOpt1.Visible = True
+        ctlOpt2.Visible = True
+        ctlName.Enabled = True
+
+    End Sub
+
+    ''' <summary>
+    ''' Writes a page with the reminder's name, date, time and notes, as its labels show them, into
+    ''' PROGRAM.HTMLDirectory (Reminder_1.htm for reminder 1), and opens it in the browser.
+    ''' </summary>
+    Private Sub R_PrepareNOpenHTMLAlert(ByVal iTimer As Integer)
+
+        Dim sFile As String 'HTML Alert File
+        Dim sName As String 'NAME Reminder Label Text
+        Dim sHTML As String 'HTML Alert Page
+
+        sFile = PROGRAM.HTMLDirectory & "Reminder_" & System.Convert.ToString(iTimer) & ".htm"
+        sName = System.Net.WebUtility.HtmlEncode(FindControl("R_lblReminder_" & System.Convert.ToString(iTimer)).Text)
+
+        ' Notes are encoded too, so a default such as "<enter info about reminder>" shows as text.
+        sHTML = "<html><head><title>" & sName & "</title></head><body>" & _
+                "<h1>" & sName & "</h1>" & _
+                "<p>" & FindControl("R_lblDate_" & System.Convert.ToString(iTimer)).Text & "</p>" & _
+                "<p>" & FindControl("R_lblTime_" & System.Convert.ToString(iTimer)).Text & "</p>" & _
+                "<p>" & System.Net.WebUtility.HtmlEncode(FindControl("R_txtNotes_" & System.Convert.ToString(iTimer)).Text) & "</p>" & _
+                "</body></html>"
+
+        mFile.Save(sFile, sHTML)
+        mBrowser._Open(sFile)
+
+    End Sub
+
 #End Region
 
 End Class

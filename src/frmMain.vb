@@ -280,6 +280,18 @@ Partial Public Class frmMain
 
 #End Region
 
+    Structure TimerColorFunction
+        Dim Increase, Decrease, Save, _Else As Integer
+    End Structure
+
+    Structure TabName
+        Dim Timer, AlarmClock, DayReminder As String
+    End Structure
+
+    Structure FormText
+        Dim AppName As String
+    End Structure
+
     Dim TimerCF As TimerColorFunction
 
     Dim TabN As TabName

@@ -190,7 +190,7 @@ Partial Public Class frmMain_Free
             Else
 
                 ' IS THIS A WAV FILE ?
-                If mFile.CheckExtension(SOUD(i_SoundNumber).Location, ".WAV") = False Then
+                If mString.CheckExtension(SOUD(i_SoundNumber).Location, ".WAV") = False Then
                     b_Wav_File_Exists = False      ' No, it is not
                 Else
                     ' PASSED ALL THE CRITERIA, NOW LETS PLAY IT

@@ -173,7 +173,7 @@ Partial Public Class frmSounds
 			sFilename = Sound.SOUD(Sound.SOU_DIAG.Index).Location
 
 		Else
-			If mFile.CheckExtension(sFilename, ".WAV") = False Then
+			If mString.CheckExtension(sFilename, ".WAV") = False Then
 				MsgBox("Sound must be a wave file!", MsgBoxStyle.Critical, "WAV File Error!")
 				mTextbox.HighlightText(txtFile)
 				Exit Sub
@@ -325,7 +325,7 @@ Partial Public Class frmSounds
 		bSave = True
 
 		'See that it is a wave file
-		If mFile.CheckExtension(txtFile.Text, ".WAV") = False Then
+		If mString.CheckExtension(txtFile.Text, ".WAV") = False Then
 			bSave = False
 		End If
 
@@ -375,7 +375,7 @@ Partial Public Class frmSounds
 			Exit Sub
 		End If
 
-		If mFile.CheckExtension(sFile, ".WAV") = False Then
+		If mString.CheckExtension(sFile, ".WAV") = False Then
 			MsgBox("Sound must be a wave file!", MsgBoxStyle.Critical, "WAV File Error!")
 			mTextbox.HighlightText(txtFile)
 			Exit Sub

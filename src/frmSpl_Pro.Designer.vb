@@ -62,6 +62,8 @@ Partial Class frmSpl_Pro
         '
         'tmrUnload
         '
+        Me.tmrUnload.Enabled = True
+        Me.tmrUnload.Interval = 2000
         '
         'NotifyIcon
         '
@@ -91,6 +93,7 @@ Partial Class frmSpl_Pro
         '
         'tmrOpacity
         '
+        Me.tmrOpacity.Interval = 50
         '
         'Label3
         '

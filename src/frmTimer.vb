@@ -244,7 +244,7 @@ Partial Public Class frmTimer
                 Exit Sub
             Else
                 sLocation = SOUD(vPos).Location
-                If Not mFile.CheckExtension(sLocation, ".WAV") Then
+                If Not mString.CheckExtension(sLocation, ".WAV") Then
                     MsgBox("Sound must be a wave file! Please go back to Sound settings and update file using .WAV format.", MsgBoxStyle.Critical, "WAV File Error!")
                     cboSound.Select()
                     Exit Sub

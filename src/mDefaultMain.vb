@@ -294,8 +294,8 @@ Module mDefaultMain
     SaveSetting(APP_NAME, SEC_NAME, "QuickEdit", CStr(gb_QuickEdit))
     SaveSetting(APP_NAME, SEC_NAME, "AutoStart", CStr(gb_AutoStart))
 
-    regKey = Registry.LocalMachine.OpenSubKey _
-    ("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
+    regKey = Registry.LocalMachine.CreateSubKey _
+    ("SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
     If gb_AutoStart = True Then
       regKey.SetValue(SEC_NAME, _
          Application.ExecutablePath.ToString & " -min")
@@ -459,12 +459,6 @@ Module mDefaultMain
     Next
   End Function
 
-  Private Function DeleteFile(ByVal Filename As String)
-    Dim fsobject As FileStream
-
-    File.Delete(Filename)
-  End Function
-
   Private Function String_IsEmpty(ByVal StrBuf As String) As Boolean
     ' VB string equality treats Nothing as equal to String.Empty, so Nothing also counts as empty.
     If StrBuf = String.Empty Then Return True
@@ -499,34 +493,6 @@ Module mDefaultMain
         allow_v = True
       End If
     Next
-  End Function
-
-  Private Function Read_DataTextFile(ByVal Filename As String)
-    ' OpenOrCreate means a missing file is created empty and "" is returned.
-    Dim fsobject As New FileStream(Filename, FileMode.OpenOrCreate)
-    Dim ss_read As StreamReader = New StreamReader(fsobject)
-    Read_DataTextFile = ss_read.ReadToEnd
-    ss_read.Close()
-    fsobject.Close()
-  End Function
-
-  Private Function Save_DataTextFile(ByVal Filename As String, ByVal DataString As String)
-
-    Dim fsobject As FileStream
-
-    ' The file is removed and recreated, so no old content remains past the new end.
-    DeleteFile(Filename)
-
-    fsobject = New FileStream(Filename, FileMode.Create)
-
-    Dim SS_write As StreamWriter = New StreamWriter(fsobject)
-
-    SS_write.Write(DataString)
-
-    SS_write.Close()
-
-    fsobject.Close()
-
   End Function
 
   Private Function RandomNumber(ByVal MinimumNo As Double, ByVal MaximumNo As Double) As Integer

@@ -1,0 +1,65 @@
+''' <summary>The PRO main form's timers, alarms and counters, run as a user runs them.</summary>
+Public Class MainFormTests
+
+    Public Sub New()
+        Startup.Started()
+    End Sub
+
+    <Fact>
+    Public Sub A_countdown_ends_in_its_alert_which_is_dismissed()
+        Using oForm As frmMain = OpenMain()
+            Focus(oForm.T_lblActive_1)
+            oForm.T_optDown_1.Checked = True
+            oForm.T_txtHour_1.Text = "0" : oForm.T_txtMin_1.Text = "0" : oForm.T_txtSec_1.Text = "2"
+            ClickLink(oForm.T_lblActive_1)
+            Assert.Equal("STOP", oForm.T_lblActive_1.Text)
+            Assert.True(WaitFor(Function() oForm.T_lblAlert_1.Visible, 10))
+            Assert.False(oForm.T_txtSec_1.Visible)
+            ClickLink(oForm.T_lblAlert_1)
+            Assert.False(oForm.T_lblAlert_1.Visible)
+            Assert.True(oForm.T_txtSec_1.Visible)
+            Assert.Equal("ACTIVATE", oForm.T_lblActive_1.Text)
+            oForm.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub A_count_up_runs_until_stopped_and_reset_clears_it()
+        Using oForm As frmMain = OpenMain()
+            Focus(oForm.T_lblActive_2)
+            oForm.T_optUp_2.Checked = True
+            oForm.T_txtHour_2.Text = "0" : oForm.T_txtMin_2.Text = "0" : oForm.T_txtSec_2.Text = "58"
+            ClickLink(oForm.T_lblActive_2)
+            Assert.True(WaitFor(Function() oForm.T_txtMin_2.Text = "1", 10))
+            ClickLink(oForm.T_lblActive_2)
+            Assert.Equal("ACTIVATE", oForm.T_lblActive_2.Text)
+            ClickLink(oForm.T_lblReset_2)
+            Assert.Equal("0:0:0", oForm.T_txtHour_2.Text & ":" & oForm.T_txtMin_2.Text & ":" & oForm.T_txtSec_2.Text)
+            oForm.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub An_alarm_set_from_the_clock_for_today_goes_off_and_is_dismissed()
+        Using oForm As frmMain = OpenMain()
+            oForm.TabControl.SelectedTab = oForm.tabAlarm
+            Focus(oForm.A_lblNotify_1)
+            WhenShown(Of frmAlarm_DayNotify)(Sub(f)
+                                                 ClickLink(f.lblToday)
+                                                 f.Close()
+                                             End Sub)
+            ClickLink(oForm.A_lblNotify_1)
+            Assert.Equal("True", CStr(CallByName(ScreenShot.SS_ALAD(1), DayName(), CallType.Get)))
+            CallPrivate(oForm.A_lblSetGoOff_2, "OnClick", EventArgs.Empty)
+            oForm.A_optOn_1.Checked = True
+            Assert.True(WaitFor(Function() oForm.A_lblAlert_1.Visible, 10))
+            Focus(oForm.A_lblAlert_1)
+            ClickLink(oForm.A_lblAlert_1)
+            Assert.False(oForm.A_lblAlert_1.Visible)
+            Assert.True(oForm.A_txtHour_1.Visible)
+            oForm.A_optOff_1.Checked = True
+            oForm.Close()
+        End Using
+    End Sub
+
+End Class
