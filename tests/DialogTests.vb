@@ -7,28 +7,33 @@ Public Class DialogTests
 
     <Fact>
     Public Sub Settings_save_every_option_and_the_next_start_reads_them_back()
-        Using oForm As New frmSettings
-            oForm.Show()
-            oForm.optSave60.Checked = True
-            oForm.chkTopMost.Checked = True
-            oForm.optReset.Checked = True
-            oForm.cboPostCount.Value = 5
-            oForm.optLastPosition.Checked = True
-            oForm.chkAutoStart.Checked = False
-            ClickLink(oForm.lblSave)
-        End Using
-        gb_TopMost = False : gi_DelayPostCount = 0 : gi_ScreenShotData = 0 : gb_ResetAllTimers = False
-        LoadRegistryData()
-        Assert.Equal({1, 5}, {gi_ScreenShotData, gi_DelayPostCount})
-        Assert.Equal({True, True, False, True, False}, {gb_TopMost, gb_ResetAllTimers, gb_RememberNamesTimesSounds, gb_LastPosition, gb_AutoStart})
+        Dim sPrinted As String = ""
+        Using oMain As frmMain = OpenMain()
+            WhenShown(Of frmSettings)(Sub(f)
+                                          f.optSave60.Checked = True
+                                          f.chkTopMost.Checked = True
+                                          f.optReset.Checked = True
+                                          f.cboPostCount.Value = 5
+                                          f.optLastPosition.Checked = True
+                                          f.chkAutoStart.Checked = False
+                                          ClickLink(f.lblSave)
+                                      End Sub)
+            ClickLink(oMain.lblSettings)
+            Assert.True(oMain.TopMost And oMain.TimerScreenShot.Enabled)
+            gb_TopMost = False : gi_DelayPostCount = 0 : gi_ScreenShotData = 0 : gb_ResetAllTimers = False
+            LoadRegistryData()
+            Assert.Equal({1, 5}, {gi_ScreenShotData, gi_DelayPostCount})
+            Assert.Equal({True, True, False, True, False}, {gb_TopMost, gb_ResetAllTimers, gb_RememberNamesTimesSounds, gb_LastPosition, gb_AutoStart})
 
-        Using oForm As New frmSettings
-            oForm.Show()
-            ClickLink(oForm.lblDefault)
-            Dim sPrinted As String = Printed(Sub() ClickLink(oForm.lblHelp))
-            Assert.Contains("Browser: http://countdown.example/pro2/help.asp", sPrinted)
-            ClickLink(oForm.lblSave)
+            WhenShown(Of frmSettings)(Sub(f)
+                                          ClickLink(f.lblDefault)
+                                          sPrinted = Printed(Sub() ClickLink(f.lblHelp))
+                                          ClickLink(f.lblSave)
+                                      End Sub)
+            ClickLink(oMain.lblSettings)
+            oMain.Close()
         End Using
+        Assert.Contains("Browser: http://countdown.example/pro2/help.asp", sPrinted)
         LoadRegistryData()
         Assert.Equal({2, 3}, {gi_ScreenShotData, gi_DelayPostCount})
         Assert.Equal({False, True, True}, {gb_TopMost, gb_RememberNamesTimesSounds, gb_AutoStart})

@@ -1,18 +1,8 @@
-''' <summary>The trial gate, and the date, time and colour rules the alarms and reminders rest on.</summary>
+''' <summary>The date, time and colour rules the alarms and reminders rest on.</summary>
 Public Class RulesTests
 
     Public Sub New()
         Startup.Started()
-    End Sub
-
-    <Fact>
-    Public Sub Trial_gate_starts_at_one_on_a_fresh_home_and_counts_each_start()
-        Assert.Equal(1, Startup.FirstTrialCount)
-        Dim iBefore As Integer = gi_TrialCount
-        Assert.True(UseTrialVersion())
-        Assert.Equal(iBefore + 1, gi_TrialCount)
-        Assert.Equal(35 - gi_TrialCount, gi_TrialCountLeft)
-        Assert.False(gb_EngagePROVersion)
     End Sub
 
     <Fact>

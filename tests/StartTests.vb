@@ -10,6 +10,16 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub Start0_the_trial_gate_starts_at_one_on_a_fresh_home_and_counts_each_start()
+        Assert.Equal(1, Startup.FirstTrialCount)
+        Dim iBefore As Integer = gi_TrialCount
+        Assert.True(UseTrialVersion())
+        Assert.Equal(iBefore + 1, gi_TrialCount)
+        Assert.Equal(35 - gi_TrialCount, gi_TrialCountLeft)
+        Assert.False(gb_EngagePROVersion)
+    End Sub
+
+    <Fact>
     Public Sub Start1_an_early_trial_start_opens_the_PRO_form_and_saves_the_counter()
         Dim bShown As Boolean
         WhenShown(Of frmMain)(Sub(f)
