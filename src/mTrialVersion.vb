@@ -289,6 +289,8 @@ Public Module mTrialVersion
         ' A missing value, or one whose decoded count begins with 0, is replaced by a fresh random
         ' string and flagged as created. Rejecting a leading 0 keeps the count between 100 and
         ' 999. That way CStr always gives the three characters the save and read routines expect.
+        ' A new count is also drawn again above 999 - i_NumberOfFreeStartUps, so that its ToCount
+        ' keeps three digits too.
         sCountUpVer2008 = GetSetting(sAPP_NAME, sSEC_NAME, s_RegUpName, "")
         '/// If the first digit of the count is 0 then create a new count.
         Do
@@ -297,7 +299,7 @@ Public Module mTrialVersion
                 b_UpCreated = True
             End If
             sNumbers = RetrieveUpCount(sCountUpVer2008)
-            If Left(sNumbers, 1) <> "0" Then
+            If Left(sNumbers, 1) <> "0" And Not (b_UpCreated And Val(sNumbers) > 999 - i_NumberOfFreeStartUps) Then
                 '/// Everything 0K
                 Exit Do
             Else

@@ -30,6 +30,8 @@ Public Class DataTests
 
     <Fact>
     Public Sub Sound_saves_and_loads_back_and_restores_the_built_in_sounds()
+        ' LoadData adds to the list in memory, which is empty when the program starts.
+        Sound.SOU_DIAG.UBound = 0
         Sound.LoadData()
         Sound.DeleteRecord(Sound.RecordExists("<Ring>"))
         Dim i As Integer = CInt(Sound.SOU_DIAG.UBound) + 1
@@ -37,6 +39,7 @@ Public Class DataTests
         Sound.SOUD(i).Name = "Chime"
         Sound.SOUD(i).Location = "/tmp/chime.wav"
         Sound.SaveData()
+        Sound.SOU_DIAG.UBound = 0
         Sound.LoadData()
         Assert.Equal("/tmp/chime.wav", Sound.SOUD(CInt(Sound.RecordExists("Chime"))).Location)
         Assert.EndsWith("SOUNDS\ring.wav", Sound.SOUD(CInt(Sound.RecordExists("<Ring>"))).Location)

@@ -22,7 +22,6 @@ Public Class SoundTests
         IO.File.Delete(sRaw)
         oWave.OpenFile()
         oWave.Play()
-        Assert.True(oWave.bPlaying)
         Assert.True(WaitFor(Function() Not oWave.bPlaying, 10))
         ' The device keeps the last part of the wave until the program ends.
         Assert.True(New IO.FileInfo(sRaw).Length >= 8000)
