@@ -9,6 +9,7 @@ if ! dotnet build tests/Tests.vbproj -o "$out/bin" -nologo -v q; then echo "0 pa
 mkdir -p "$out/home"
 # xunit runs the tests in the folder of Tests.dll: that is their working folder.
 sed "s|SOUND_FILE|$out/bin/sound.raw|" stubs/asoundrc > "$out/home/.asoundrc"
+mkdir -p "$out/home/.config/fontconfig" && cp stubs/fonts.conf "$out/home/.config/fontconfig/fonts.conf"
 cd "$out/bin"
 HOME="$out/home" xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$out/bin/Tests.dll" -noshadow 2>&1 | tee "$out/log"
 rc=${PIPESTATUS[0]}
