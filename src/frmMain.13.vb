@@ -553,8 +553,8 @@ Partial Public Class frmMain
                 '' Get the Timer Settings
                 bIsChecked = CBool(oT_TimerAlert_X.Checked = True)
 
-                ' For an unchecked timer the name stays String.Empty. That name is used for the
-                ' lookup below and is also written to ScreenShot.SS_TPRD(J).Name.
+                ' For an unchecked timer the name stays String.Empty, so no profile is found below;
+                ' ScreenShot.SS_TPRD(J).Name keeps the name its link shows.
                 If bIsChecked = True Then
                     sTimerProfileName = oT_TimerName_X.Text
                 End If
@@ -585,7 +585,7 @@ Partial Public Class frmMain
                 End If
                 ''------------------
                 '' Update the Main form Timer
-                ScreenShot.SS_TPRD(J).Name = sTimerProfileName
+                ScreenShot.SS_TPRD(J).Name = oT_TimerName_X.Text
                 ScreenShot.SS_TPRD(J).Hour = CStr(oT_TimerHour_X.Text)
                 ScreenShot.SS_TPRD(J).Minute = CStr(oT_TimerMin_X.Text)
                 ScreenShot.SS_TPRD(J).Second = CStr(oT_TimerSec_X.Text)
