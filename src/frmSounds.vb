@@ -193,7 +193,8 @@ Partial Public Class frmSounds
 	End Sub
 
 	Private Sub chkLoop_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkLoop.CheckedChanged
-
+		'While ticked, tmrSoundPlay plays the wave again each time it ends.
+		bRepeatWave = chkLoop.Checked
 	End Sub
 
 	Private Sub cmdFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFile.Click
@@ -298,15 +299,24 @@ Partial Public Class frmSounds
 	End Sub
 
 	Private Sub cmdStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdStop.Click
-		'Stop playing the sound
+		'Stop playing the sound, and the looping with it
+		If tmrSoundPlay.Enabled = True Then
+			tmrSoundPlay.Enabled = False
+			cmdPlay.Enabled = True
+		End If
 		PlayWave.StopPlay()
 	End Sub
 
 	Private Sub tmrSoundPlay_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrSoundPlay.Tick
-		' The timer stops itself and re-enables Play once playback has finished.
+		' Once playback has finished, the wave plays again while Loop is ticked; otherwise the
+		' timer stops itself and re-enables Play.
 		If PlayWave.bPlaying <> True Then
-			tmrSoundPlay.Enabled = False
-			cmdPlay.Enabled = True
+			If bRepeatWave = True Then
+				PlayWave.Play()
+			Else
+				tmrSoundPlay.Enabled = False
+				cmdPlay.Enabled = True
+			End If
 		End If
 	End Sub
 
@@ -498,7 +508,8 @@ Partial Public Class frmSounds
 	Private Sub frmSounds_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
 		Dim bFlag As Boolean = True
 
-		'If a sound is playing, then stop it from playing.
+		'If a sound is playing, then stop it from playing, and from looping.
+		tmrSoundPlay.Enabled = False
 		If PlayWave.bPlaying = bFlag Then
 			'Stop it
 			PlayWave.StopPlay()
