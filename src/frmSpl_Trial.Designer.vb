@@ -120,7 +120,7 @@ Partial Class frmSpl_Trial
         Me.lblEnter.LinkArea = New System.Windows.Forms.LinkArea(0, 17)
         Me.lblEnter.LinkBehavior = System.Windows.Forms.LinkBehavior.NeverUnderline
         Me.lblEnter.LinkColor = System.Drawing.Color.White
-        Me.lblEnter.Location = New System.Drawing.Point(410, 200)
+        Me.lblEnter.Location = New System.Drawing.Point(300, 202)
         Me.lblEnter.Name = "lblEnter"
         Me.lblEnter.Size = New System.Drawing.Size(270, 36)
         Me.lblEnter.TabIndex = 85
@@ -191,7 +191,7 @@ Partial Class frmSpl_Trial
         Me.lblIDNumber.ForeColor = System.Drawing.Color.White
         Me.lblIDNumber.Location = New System.Drawing.Point(365, 160)
         Me.lblIDNumber.Name = "lblIDNumber"
-        Me.lblIDNumber.Size = New System.Drawing.Size(168, 16)
+        Me.lblIDNumber.Size = New System.Drawing.Size(112, 16)
         Me.lblIDNumber.TabIndex = 103
         Me.lblIDNumber.Visible = False
         '
@@ -221,7 +221,7 @@ Partial Class frmSpl_Trial
         Me.lblSerialValid.LinkArea = New System.Windows.Forms.LinkArea(0, 15)
         Me.lblSerialValid.LinkBehavior = System.Windows.Forms.LinkBehavior.NeverUnderline
         Me.lblSerialValid.LinkColor = System.Drawing.Color.White
-        Me.lblSerialValid.Location = New System.Drawing.Point(634, 190)
+        Me.lblSerialValid.Location = New System.Drawing.Point(277, 220)
         Me.lblSerialValid.Name = "lblSerialValid"
         Me.lblSerialValid.Size = New System.Drawing.Size(159, 24)
         Me.lblSerialValid.TabIndex = 105
@@ -239,7 +239,7 @@ Partial Class frmSpl_Trial
         Me.lblSerialInvalid.LinkArea = New System.Windows.Forms.LinkArea(0, 22)
         Me.lblSerialInvalid.LinkBehavior = System.Windows.Forms.LinkBehavior.NeverUnderline
         Me.lblSerialInvalid.LinkColor = System.Drawing.Color.White
-        Me.lblSerialInvalid.Location = New System.Drawing.Point(634, 190)
+        Me.lblSerialInvalid.Location = New System.Drawing.Point(277, 220)
         Me.lblSerialInvalid.Name = "lblSerialInvalid"
         Me.lblSerialInvalid.Size = New System.Drawing.Size(167, 24)
         Me.lblSerialInvalid.TabIndex = 106
@@ -250,9 +250,11 @@ Partial Class frmSpl_Trial
         '
         'txtSerial_1
         '
-        Me.txtSerial_1.Location = New System.Drawing.Point(634, 216)
+        Me.txtSerial_1.Location = New System.Drawing.Point(300, 180)
         Me.txtSerial_1.Name = "txtSerial_1"
+        Me.txtSerial_1.Size = New System.Drawing.Size(40, 20)
         Me.txtSerial_1.TabIndex = 107
+        Me.txtSerial_1.Visible = False
         '
         'lblSerialTitle
         '
@@ -260,7 +262,7 @@ Partial Class frmSpl_Trial
         Me.lblSerialTitle.BackColor = System.Drawing.Color.Transparent
         Me.lblSerialTitle.Font = New System.Drawing.Font("Verdana", 7.0!, System.Drawing.FontStyle.Bold)
         Me.lblSerialTitle.ForeColor = System.Drawing.Color.White
-        Me.lblSerialTitle.Location = New System.Drawing.Point(605, 178)
+        Me.lblSerialTitle.Location = New System.Drawing.Point(277, 184)
         Me.lblSerialTitle.Name = "lblSerialTitle"
         Me.lblSerialTitle.Size = New System.Drawing.Size(20, 12)
         Me.lblSerialTitle.TabIndex = 108
@@ -269,15 +271,19 @@ Partial Class frmSpl_Trial
         '
         'txtSerial_3
         '
-        Me.txtSerial_3.Location = New System.Drawing.Point(718, 216)
+        Me.txtSerial_3.Location = New System.Drawing.Point(380, 180)
         Me.txtSerial_3.Name = "txtSerial_3"
+        Me.txtSerial_3.Size = New System.Drawing.Size(40, 20)
         Me.txtSerial_3.TabIndex = 110
+        Me.txtSerial_3.Visible = False
         '
         'txtSerial_2
         '
-        Me.txtSerial_2.Location = New System.Drawing.Point(662, 216)
+        Me.txtSerial_2.Location = New System.Drawing.Point(340, 180)
         Me.txtSerial_2.Name = "txtSerial_2"
+        Me.txtSerial_2.Size = New System.Drawing.Size(40, 20)
         Me.txtSerial_2.TabIndex = 111
+        Me.txtSerial_2.Visible = False
         '
         'Panel1
         '

@@ -58,6 +58,7 @@ Public Class frmSpl_Trial
             lblBasic.Visible = False
             lblLoadDisplay.Visible = False
             lblJalveto.Visible = False
+            Panel1.Visible = False
 
             '----> Show.
             lblIDTitle.Visible = True
