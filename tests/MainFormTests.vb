@@ -6,8 +6,9 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
-    Public Sub A_countdown_ends_in_its_alert_which_is_dismissed()
+    Public Sub A_countdown_ends_in_its_alert_which_beeps_until_dismissed()
         Using oForm As frmMain = OpenMain()
+            Assert.Equal("<Default>", SS_TPRD(1).Sound)
             Focus(oForm.T_lblActive_1)
             oForm.T_optDown_1.Checked = True
             oForm.T_txtHour_1.Text = "0" : oForm.T_txtMin_1.Text = "0" : oForm.T_txtSec_1.Text = "2"
@@ -15,7 +16,10 @@ Public Class MainFormTests
             Assert.Equal("STOP", oForm.T_lblActive_1.Text)
             Assert.True(WaitFor(Function() oForm.T_lblAlert_1.Visible, 10))
             Assert.False(oForm.T_txtSec_1.Visible)
+            ' The default sound beeps through the sound device again and again.
+            Assert.True(SoundTests.PlaysAgain(1))
             ClickLink(oForm.T_lblAlert_1)
+            Assert.False(SoundTests.PlaysAgain(1))
             Assert.False(oForm.T_lblAlert_1.Visible)
             Assert.True(oForm.T_txtSec_1.Visible)
             Assert.Equal("ACTIVATE", oForm.T_lblActive_1.Text)
@@ -37,6 +41,22 @@ Public Class MainFormTests
             Assert.Equal("0:0:0", oForm.T_txtHour_2.Text & ":" & oForm.T_txtMin_2.Text & ":" & oForm.T_txtSec_2.Text)
             oForm.Close()
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub SAVE_ALL_keeps_the_names_of_the_timers_that_are_not_ticked()
+        Dim oSlots() As ScreenShot.ScreenShotTimerProfileData = {SS_TPRD(1), SS_TPRD(2)}
+        Using oForm As frmMain = OpenMain()
+            oForm.chkTimer_1.Checked = True
+            oForm.chkTimer_2.Checked = False
+            WhenShown(Of Form)(Sub(f) f.Controls.OfType(Of Button).First(Function(b) b.Text.Contains("Yes")).PerformClick(), "MessageBoxForm")
+            ClickLink(oForm.T_lblSave_All)
+            Assert.Equal({oForm.T_lblTimer_1.Text, oForm.T_lblTimer_2.Text}, {SS_TPRD(1).Name, SS_TPRD(2).Name})
+            Assert.NotEqual("", SS_TPRD(2).Name)
+            oForm.chkTimer_1.Checked = False
+            oForm.Close()
+        End Using
+        SS_TPRD(1) = oSlots(0) : SS_TPRD(2) = oSlots(1) : ScreenShot.TimerProfile_SaveData()
     End Sub
 
     <Fact>

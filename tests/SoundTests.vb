@@ -15,6 +15,39 @@ Public Class SoundTests
         Return sPath
     End Function
 
+    ''' <summary>
+    ''' True when the sound device writes its file (sound.raw) again within the given seconds,
+    ''' a second after the call: a sound is still being played.
+    ''' </summary>
+    Public Shared Function PlaysAgain(ByVal iSeconds As Integer) As Boolean
+        Dim sRaw As String = IO.Path.Combine(Environment.CurrentDirectory, "sound.raw")
+        Dim fWritten As Func(Of String) = Function() If(IO.File.Exists(sRaw), IO.File.GetLastWriteTimeUtc(sRaw).Ticks & "/" & New IO.FileInfo(sRaw).Length, "")
+        WaitFor(Function() False, 1)
+        Dim sBefore As String = fWritten()
+        Return WaitFor(Function() fWritten() <> sBefore, iSeconds)
+    End Function
+
+    <Fact>
+    Public Sub A_looped_wave_plays_again_until_Stop()
+        Startup.Started()
+        Dim bReminder As Boolean = gb_SoundReminder
+        gb_SoundReminder = False
+        Using oForm As New frmSounds
+            oForm.Show()
+            oForm.lstSound.SelectedItem = "!New Sound!"
+            oForm.txtFile.Text = MakeWave("loop.wav", 2)
+            oForm.chkLoop.Checked = True
+            oForm.cmdPlay.PerformClick()
+            Assert.True(PlaysAgain(3))
+            Assert.True(PlaysAgain(3))
+            oForm.cmdStop.PerformClick()
+            Assert.True(oForm.cmdPlay.Enabled)
+            Assert.False(PlaysAgain(2))
+            oForm.Close()
+        End Using
+        gb_SoundReminder = bReminder
+    End Sub
+
     <Fact>
     Public Sub A_wave_plays_to_its_end_through_the_sound_device()
         Dim sRaw As String = IO.Path.Combine(Environment.CurrentDirectory, "sound.raw")

@@ -37,13 +37,16 @@ Public Class StartTests
         Do While gi_TrialCount < 5
             UseTrialVersion()
         Loop
-        Dim sPrinted As String = "", bInvalid As Boolean, bPRO As Boolean
+        Dim sPrinted As String = "", bInvalid As Boolean, bPRO As Boolean, oHidden As New List(Of String)
         WhenShown(Of frmSpl_Trial)(Sub(f)
                                        sPrinted = Printed(Sub() ClickLink(f.lblPurchase))
-                                       Assert.True(f.txtSerial_1.Visible)
+                                       ' The ID and the serial entry show inside the window, over the panel.
+                                       For Each c As Control In {f.lblIDTitle, f.lblIDNumber, f.txtSerial_1, f.txtSerial_2, f.txtSerial_3, f.lblEnter}
+                                           If Not (c.Visible AndAlso f.ClientRectangle.Contains(c.Bounds) AndAlso f.GetChildAtPoint(c.Location + New Size(2, 2), GetChildAtPointSkip.Invisible) Is c) Then oHidden.Add(c.Name)
+                                       Next
                                        f.txtSerial_1.Text = "123" : f.txtSerial_2.Text = "456" : f.txtSerial_3.Text = "78x"
                                        ClickLink(f.lblEnter)
-                                       bInvalid = f.lblSerialInvalid.Visible And Not f.lblSerialValid.Visible
+                                       bInvalid = f.lblSerialInvalid.Visible And Not f.lblSerialValid.Visible And f.ClientRectangle.Contains(f.lblSerialInvalid.Bounds)
                                        ClickLink(f.lblTry)
                                    End Sub)
         WhenShown(Of frmMain)(Sub(f)
@@ -53,6 +56,7 @@ Public Class StartTests
         RunMain()
         Assert.Equal(6, gi_TrialCount)
         Assert.Contains("order.asp?ID=" & Mid(CStr(PROGRAM.IDNumber), 1, 3) & "-", sPrinted)
+        Assert.Empty(oHidden)
         Assert.True(bInvalid)
         Assert.True(bPRO)
     End Sub
