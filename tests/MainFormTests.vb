@@ -17,7 +17,8 @@ Public Class MainFormTests
             Assert.True(WaitFor(Function() oForm.T_lblAlert_1.Visible, 10))
             Assert.False(oForm.T_txtSec_1.Visible)
             ' The default sound beeps through the sound device again and again.
-            Assert.True(SoundTests.PlaysAgain(1))
+            Assert.True(SoundTests.PlaysTone(3))
+            Assert.True(SoundTests.PlaysTone(3))
             ClickLink(oForm.T_lblAlert_1)
             Assert.False(SoundTests.PlaysAgain(1))
             Assert.False(oForm.T_lblAlert_1.Visible)

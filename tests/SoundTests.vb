@@ -27,6 +27,23 @@ Public Class SoundTests
         Return WaitFor(Function() fWritten() <> sBefore, iSeconds)
     End Function
 
+    ''' <summary>
+    ''' True when, within the given seconds, the sound device writes a new file (sound.raw) that holds
+    ''' sound: bytes other than the silence value 128.
+    ''' </summary>
+    Public Shared Function PlaysTone(ByVal iSeconds As Integer) As Boolean
+        Dim sRaw As String = IO.Path.Combine(Environment.CurrentDirectory, "sound.raw")
+        IO.File.Delete(sRaw)
+        Return WaitFor(Function()
+                           If Not IO.File.Exists(sRaw) Then Return False
+                           Using oRaw As New IO.FileStream(sRaw, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite Or IO.FileShare.Delete)
+                               Dim oBytes As New IO.MemoryStream
+                               oRaw.CopyTo(oBytes)
+                               Return oBytes.ToArray().Any(Function(b) b <> 128)
+                           End Using
+                       End Function, iSeconds)
+    End Function
+
     <Fact>
     Public Sub A_looped_wave_plays_again_until_Stop()
         Startup.Started()
