@@ -138,7 +138,6 @@ Public Class ProfileTests
     <Fact>
     Public Sub A_wave_is_added_as_a_sound_played_and_deleted_with_the_warning_for_a_new_file_only()
         Dim sWave As String = SoundTests.MakeWave("kettle.wav", 2)
-        Dim sRaw As String = IO.Path.Combine(Environment.CurrentDirectory, "sound.raw")
         Dim iWarnings As Integer = 0
         Dim bSaved As Boolean = False
         Dim lPlayed As Long = 0
@@ -156,10 +155,10 @@ Public Class ProfileTests
                                         Sound.SOU_DIAG.UBound = 0 : Sound.LoadData()
                                         bSaved = Sound.RecordExists("Kettle") > -1
                                         f.lstSound.SelectedItem = "Kettle"
-                                        IO.File.Delete(sRaw)
+                                        IO.File.Delete(SoundTests.sRaw)
                                         f.cmdPlay.PerformClick()
                                         WaitFor(Function() f.cmdPlay.Enabled, 10)
-                                        lPlayed = If(IO.File.Exists(sRaw), New IO.FileInfo(sRaw).Length, 0)
+                                        lPlayed = If(IO.File.Exists(SoundTests.sRaw), New IO.FileInfo(SoundTests.sRaw).Length, 0)
                                         ClickLink(f.lblDelete)
                                         f.Close()
                                     End Sub)

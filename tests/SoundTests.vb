@@ -1,6 +1,9 @@
 ''' <summary>The alert wave, played through the sound device (stubs/asoundrc writes it to sound.raw).</summary>
 Public Class SoundTests
 
+    ''' <summary>The file that the sound device (stubs/asoundrc) writes what it plays to.</summary>
+    Public Shared ReadOnly sRaw As String = IO.Path.Combine(Environment.CurrentDirectory, "sound.raw")
+
     Public Shared Function MakeWave(ByVal sName As String, ByVal dSeconds As Double) As String
         Dim sPath As String = IO.Path.Combine(Environment.CurrentDirectory, sName)
         Dim iSamples As Integer = CInt(8000 * dSeconds)
@@ -20,7 +23,6 @@ Public Class SoundTests
     ''' a second after the call: a sound is still being played.
     ''' </summary>
     Public Shared Function PlaysAgain(ByVal iSeconds As Integer) As Boolean
-        Dim sRaw As String = IO.Path.Combine(Environment.CurrentDirectory, "sound.raw")
         Dim fWritten As Func(Of String) = Function() If(IO.File.Exists(sRaw), IO.File.GetLastWriteTimeUtc(sRaw).Ticks & "/" & New IO.FileInfo(sRaw).Length, "")
         WaitFor(Function() False, 1)
         Dim sBefore As String = fWritten()
@@ -32,7 +34,6 @@ Public Class SoundTests
     ''' sound: bytes other than the silence value 128.
     ''' </summary>
     Public Shared Function PlaysTone(ByVal iSeconds As Integer) As Boolean
-        Dim sRaw As String = IO.Path.Combine(Environment.CurrentDirectory, "sound.raw")
         IO.File.Delete(sRaw)
         Return WaitFor(Function()
                            If Not IO.File.Exists(sRaw) Then Return False
@@ -67,7 +68,6 @@ Public Class SoundTests
 
     <Fact>
     Public Sub A_wave_plays_to_its_end_through_the_sound_device()
-        Dim sRaw As String = IO.Path.Combine(Environment.CurrentDirectory, "sound.raw")
         Dim oWave As New mSound.WaveFile(MakeWave("alert.wav", 2))
         IO.File.Delete(sRaw)
         oWave.OpenFile()
