@@ -334,8 +334,8 @@ Module ScreenShot
         End With
 
         For RecIdx = 1 To gi_MaxCounters
-            TmpIdx = AlarmClock.RecordExists(TmpIdx, False)
-            If TmpIdx < -1 Then
+            TmpIdx = AlarmClock.RecordExists(SS_ALAD(RecIdx).Name, False)
+            If TmpIdx > -1 Then
                 SS_ALAD(RecIdx).Sound = AlarmClock.ALAD(TmpIdx).Sound
             End If
         Next RecIdx
@@ -450,9 +450,9 @@ Module ScreenShot
         End With
 
         For RecIdx = 1 To gi_MaxCounters
-            TmpIdx = TimerProfile.RecordExists(TmpIdx, False)
-            If TmpIdx < -1 Then
-                SS_TPRD(RecIdx).Sound = SS_TPRD(TmpIdx).Sound
+            TmpIdx = TimerProfile.RecordExists(SS_TPRD(RecIdx).Name, False)
+            If TmpIdx > -1 Then
+                SS_TPRD(RecIdx).Sound = TimerProfile.TPRD(TmpIdx).Sound
             End If
         Next RecIdx
     End Sub

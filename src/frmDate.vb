@@ -484,7 +484,7 @@ ColorDialogProc:
 EH:
         Dim I_Ans As MsgBoxResult
         I_Ans = MsgBox("The application was unable to accept the color you assigned. Would you like to pick another color?", MsgBoxStyle.YesNo + MsgBoxStyle.Information, "")
-        If I_Ans = MsgBoxResult.Yes Then GoTo ColorDialogProc
+        If I_Ans = MsgBoxResult.Yes Then Resume ColorDialogProc
     End Sub
 
 End Class

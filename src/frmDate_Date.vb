@@ -34,7 +34,8 @@ Public Class frmDate_Date
             optCombo.Enabled = False
         End If
 
-        MonthCalendar.MinDate = CDate(mDateTime.SystemDate())
+        ' From the date form the lower bound is the date passed in, set above.
+        If gb_FromDateForm = False Then MonthCalendar.MinDate = CDate(mDateTime.SystemDate())
 
         b_FormLoading = False
     End Sub

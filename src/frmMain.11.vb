@@ -67,7 +67,7 @@ Partial Public Class frmMain
         mGlobals.gb_MainFormLoad = True
 
         Me.TopMost = mGlobals.gb_TopMost
-        Me.Opacity = mGlobals.gi_Opacity
+        Me.Opacity = mGlobals.gi_Opacity / 100
         cboOpacity.Text = CStr(mGlobals.gi_Opacity)
         cmdProfiles.BackColor = System.Drawing.SystemColors.Control
         cmdQuick.BackColor = System.Drawing.SystemColors.Control

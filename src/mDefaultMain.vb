@@ -176,23 +176,18 @@ Module mDefaultMain
   End Sub
 
   ''' <summary>
-  ''' Builds per-user data, backup and HTML paths from the login name, and creates any folder that
-  ''' is missing.
+  ''' Builds per-user data, backup and HTML paths in the user's own documents folder, and creates
+  ''' any folder that is missing.
   ''' </summary>
   Public Sub LoadProgramData()
 
-    Dim s_UserName As String
-
-    s_UserName = OSLoginUserName()
-
-    PROGRAM.Directory = "C:\Documents and Settings\" & s_UserName & "\My Documents\Jalveto-data\Countdown_2_0\"
-    PROGRAM.BackupDirectory = "C:\Documents and Settings\" & s_UserName & "\My Documents\Jalveto-data\Countdown_2_0\bu\"
+    PROGRAM.Directory = Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\Jalveto-data\Countdown_2_0\"
+    PROGRAM.BackupDirectory = Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\Jalveto-data\Countdown_2_0\bu\"
     ' On the first run this falls back to today. SaveData stores it, so the date stays fixed after
     ' that.
     PROGRAM.InitialRun_Date = GetSetting(APP_NAME, SEC_NAME, "InitialRun_Date", Date.Today)
     PROGRAM.Desktop = _
-                  "C:\Documents and Settings\" & _
-                  s_UserName & "\Desktop\"
+                  Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory) & "\"
     PROGRAM.LastRun_Date = Date.Today
     PROGRAM.Counter = CDbl(GetSetting(APP_NAME, SEC_NAME, "Counter", "0"))
     ' The launch count goes up in memory here. It is saved only if Main reaches SaveData.
@@ -270,7 +265,7 @@ Module mDefaultMain
   End Function
 
   ''' <summary>
-  ''' Writes every setting, then adds or removes the autostart entry under the machine-wide Run key.
+  ''' Writes every setting, then adds or removes the autostart entry under the user's own Run key.
   ''' That entry starts the app with " -min".
   ''' </summary>
   Public Function SaveRegistryData()
@@ -294,7 +289,7 @@ Module mDefaultMain
     SaveSetting(APP_NAME, SEC_NAME, "QuickEdit", CStr(gb_QuickEdit))
     SaveSetting(APP_NAME, SEC_NAME, "AutoStart", CStr(gb_AutoStart))
 
-    regKey = Registry.LocalMachine.CreateSubKey _
+    regKey = Registry.CurrentUser.CreateSubKey _
     ("SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
     If gb_AutoStart = True Then
       regKey.SetValue(SEC_NAME, _

@@ -38,11 +38,11 @@ Module mTextbox
         For Each oControl In o_Form.Controls
             If TypeOf (oControl) Is TextBox Then
                 If oControl.Name = s_Name Then
-                    Exit For
+                    Return oControl
                 End If
             End If
         Next
-        Return oControl
+        Return Nothing
     End Function
 
 End Module

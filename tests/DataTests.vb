@@ -7,6 +7,8 @@ Public Class DataTests
 
     <Fact>
     Public Sub TimerProfile_saves_and_loads_back_and_deletes()
+        ' The data files are kept in the user's own documents folder.
+        Assert.StartsWith(Environment.GetFolderPath(Environment.SpecialFolder.Personal), TimerProfile.TPR_DIAG.File_01)
         TimerProfile.LoadData()
         Dim i As Integer = CInt(TimerProfile.TPR_DIAG.UBound) + 1
         TimerProfile.TPR_DIAG.UBound = i
@@ -21,6 +23,12 @@ Public Class DataTests
         With TimerProfile.TPRD(i)
             Assert.Equal("1|2|3|False|<Ring>|5|#FF0000", String.Join("|", .Hour, .Minute, .Second, .IncCnt, .Sound, .StartDelay, .BackColor))
         End With
+        ' A timer named after the profile takes the profile's sound when it is loaded.
+        Dim oSlot As ScreenShot.ScreenShotTimerProfileData = SS_TPRD(1)
+        SS_TPRD(1).Name = "Tea" : SS_TPRD(1).Sound = "<Default>" : ScreenShot.TimerProfile_SaveData()
+        ScreenShot.TimerProfile_LoadData()
+        Assert.Equal("<Ring>", SS_TPRD(1).Sound)
+        SS_TPRD(1) = oSlot : ScreenShot.TimerProfile_SaveData()
         Assert.True(TimerProfile.RecordExists("<Default>") > 0)
         TimerProfile.DeleteRecord(i)
         TimerProfile.SaveData()
@@ -65,6 +73,12 @@ Public Class DataTests
             Assert.Equal("7|15|am|True|True|False|True|False|True|False|True|<Tele>|#00FF00",
                 String.Join("|", .Hour, .Minute, .AMPM, .AlarmOn, .Monday, .Tuesday, .Wednesday, .Thursday, .Friday, .Saturday, .Sunday, .Sound, .BackColor))
         End With
+        ' An alarm named after the profile takes the profile's sound when it is loaded.
+        Dim oSlot As ScreenShot.ScreenShotAlarmClockData = SS_ALAD(1)
+        SS_ALAD(1).Name = "Work" : SS_ALAD(1).Sound = "<Default>" : ScreenShot.AlarmClock_SaveData()
+        ScreenShot.AlarmClock_LoadData()
+        Assert.Equal("<Tele>", SS_ALAD(1).Sound)
+        SS_ALAD(1) = oSlot : ScreenShot.AlarmClock_SaveData()
         AlarmClock.DeleteRecord(i)
         AlarmClock.SaveData()
     End Sub

@@ -37,6 +37,8 @@ Public Class DialogTests
         LoadRegistryData()
         Assert.Equal({2, 3}, {gi_ScreenShotData, gi_DelayPostCount})
         Assert.Equal({False, True, True}, {gb_TopMost, gb_RememberNamesTimesSounds, gb_AutoStart})
+        ' Autostart is the user's own Run entry.
+        Assert.EndsWith(" -min", CStr(Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run").GetValue(SEC_NAME)))
     End Sub
 
     <Fact>

@@ -73,7 +73,7 @@ Public Class MainFormTests
             Assert.Equal("True", CStr(CallByName(ScreenShot.SS_ALAD(1), DayName(), CallType.Get)))
             ' The alarm rings only within its minute: its check runs every 2 seconds.
             WaitFor(Function() Now.Second < 55, 10)
-            CallPrivate(oForm.A_lblSetGoOff_2, "OnClick", EventArgs.Empty)
+            CallPrivate(oForm.A_lblSetGoOff_1, "OnClick", EventArgs.Empty)
             oForm.A_optOn_1.Checked = True
             Assert.True(WaitFor(Function() oForm.A_lblAlert_1.Visible, 10))
             Focus(oForm.A_lblAlert_1)

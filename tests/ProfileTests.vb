@@ -86,6 +86,7 @@ Public Class ProfileTests
     Public Sub A_reminder_profile_is_saved_copied_into_the_reminder_and_deleted()
         Dim oSlot As ScreenShot.ScreenShotDateAlarmData = SS_DTAD(1)
         Dim sYear As String = CStr(Now.Year + 1)
+        Dim dMin As Date
         Using oForm As frmMain = OpenMain()
             Dim bWasQuick As Boolean = UseQuick(oForm, False)
             oForm.TabControl.SelectedTab = oForm.tabReminder
@@ -95,10 +96,17 @@ Public Class ProfileTests
                                       f.txtDate.Text = "Eye Doctor"
                                       f.cboYear.Text = sYear : f.cboMonth.Text = "March" : f.cboDay.Text = "15"
                                       f.txtHour.Text = "7" : f.txtMinute.Text = "45" : f.cboAMPM.Text = "pm"
+                                      ' The calendar opens at the date chosen, its lower bound.
+                                      WhenShown(Of frmDate_Date)(Sub(d)
+                                                                     dMin = d.MonthCalendar.MinDate
+                                                                     ClickLink(d.lblChange)
+                                                                 End Sub)
+                                      f.cmdCalendar.PerformClick()
                                       ClickLink(f.lblSave)
                                       ClickLink(f.lblChange)
                                   End Sub)
             ClickLink(oForm.R_lblReminder_1)
+            Assert.Equal(New Date(CInt(sYear), 3, 15), dMin)
             Assert.Equal({"Eye Doctor", "Date: 3/15/" & sYear, "Time: 7:45 pm"}, {oForm.R_lblReminder_1.Text, oForm.R_lblDate_1.Text, oForm.R_lblTime_1.Text})
             DateAlarm.LoadData()
             Assert.True(DateAlarm.RecordExists("Eye Doctor") > -1)
