@@ -462,6 +462,7 @@ Public Class frmDate
         gs_frmDate_Date = s_DateFormat
         Dim frm As New frmDate_Date
         frm.ShowDialog()
+        frm.Dispose()
         cboMonth.Text = Month_NumericToAlpha(gi_frmDate_Date_Month)
         cboDay.Text = gi_frmDate_Date_Day
         cboYear.Text = gi_frmDate_Date_Year

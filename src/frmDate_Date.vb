@@ -24,6 +24,8 @@ Public Class frmDate_Date
             Else
                 cboMonth.Text = SS_DTAD(li_ReminderNumber)._Month
             End If
+            ' The days follow the stored month, as cboMonth_SelectedIndexChanged gives them after Load.
+            mCombobox.PopulateWithNumerics(cboDay, 1, mDateTime.DaysInMonth(cboMonth.SelectedIndex + 1), True)
             cboDay.Text = SS_DTAD(li_ReminderNumber)._Day
             cboYear.Text = SS_DTAD(li_ReminderNumber)._Year
 

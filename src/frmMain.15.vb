@@ -62,7 +62,7 @@ Partial Public Class frmMain
         '====================================================
         'ShowMin ? With Min
         '====================================================
-        If b_ShowMin1 = True Then
+        If b_ShowMin1 = True Or b_ShowHour1 = True Then
             s_Time = s_Minutes & s_Time
         End If
         '====================================================

@@ -326,9 +326,11 @@ Partial Public Class frmMain
       gs_QuickProfileName = "A"
       Dim f_Name_Quick As New frmName_Quick
       f_Name_Quick.ShowDialog()
+      f_Name_Quick.Dispose()
     Else
       Dim f_A As New frmAlarm
       f_A.ShowDialog()
+      f_A.Dispose()
     End If
 
     Me.TopMost = gb_TopMost
@@ -418,7 +420,7 @@ Partial Public Class frmMain
     ' Example: 3725 ticks give 1 hour, 2 minutes, 5 seconds, shown as "(+) 01:02:05". Under one
     ' minute only seconds show, e.g. "(+) :05".
     s_Text = ":" & s_SecondsDigit
-    If b_Minute = True Then s_Text = s_MinutesDigit & s_Text
+    If b_Minute = True Or b_Hour = True Then s_Text = s_MinutesDigit & s_Text
     If b_Hour = True Then s_Text = s_HoursDigit & ":" & s_Text
 
     s_Text = "(+) " & s_Text

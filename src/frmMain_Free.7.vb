@@ -346,7 +346,7 @@ Partial Public Class frmMain_Free
         End If
 
         s_Post = ":" & s_Sec
-        If b_Min = True Then
+        If b_Min = True Or b_Hour = True Then
             s_Post = s_Min & s_Post
         End If
         If b_Hour = True Then

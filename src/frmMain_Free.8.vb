@@ -49,6 +49,7 @@ Partial Public Class frmMain_Free
 		' Show Name Screen
 		Dim frmD As New frmName_Quick
 		frmD.ShowDialog()
+		frmD.Dispose()
 		gb_FromTimerTabFree = False
 		'----------------------------------------------------------
 		' Restore Default Name
@@ -607,6 +608,7 @@ Partial Public Class frmMain_Free
 
 		frmD = New frmAlarm_DayNotify
 		frmD.ShowDialog()
+		frmD.Dispose()
 
 		Me.TopMost = gb_TopMost
 		o_A_gbAlarm.BackColor = Me.TabControl.SelectedTab.BackColor

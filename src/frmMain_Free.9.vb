@@ -38,6 +38,7 @@ Partial Public Class frmMain_Free
 		Dim f As New frmName_Quick
 		' ShowDialog blocks, so the lines below run only after the dialog closes.
 		f.ShowDialog()
+		f.Dispose()
 		If ScreenShot.SS_ALAD(iAlarm).Name = "<Default>" Then
             ScreenShot.SS_ALAD(iAlarm).Name = "ALARM #" & iAlarm
 		End If
@@ -84,6 +85,7 @@ Partial Public Class frmMain_Free
 	Private Sub lblAbout_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblAbout.LinkClicked
 		Dim frm As New frmAbout()
 		frm.ShowDialog()
+		frm.Dispose()
 	End Sub
 	
 	Private Sub frmTimer_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize

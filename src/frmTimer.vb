@@ -523,7 +523,7 @@ StartPick:
         Exit Sub
 
 ErrorHandler:
-        If MsgBox("The application was unable to accept the color you assigned. Would you like to pick another color?", CType(MsgBoxStyle.Information + MsgBoxStyle.YesNo, MsgBoxStyle), "") = MsgBoxResult.Yes Then GoTo StartPick
+        If MsgBox("The application was unable to accept the color you assigned. Would you like to pick another color?", CType(MsgBoxStyle.Information + MsgBoxStyle.YesNo, MsgBoxStyle), "") = MsgBoxResult.Yes Then Resume StartPick
     End Sub
 
     Private Sub Label7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label7.Click
