@@ -14,7 +14,6 @@ Public Class frmDate_Date
 
             cboMonth.Items.Clear()
             mListbox.PopulateWithMonths(cboMonth)
-            mCombobox.PopulateWithNumerics(cboDay, 1, mDateTime.DaysInMonth(mDateTime.SystemMonth(False)), True)
             mCombobox.PopulateWithNumerics(cboYear, mDateTime.SystemYear(), mDateTime.SystemYear() + 100, True)
 
             ' The stored month may be a number or a month name; the combo only holds names, so
@@ -35,9 +34,6 @@ Public Class frmDate_Date
             MonthCalendar.MinDate = CDate(gs_frmDate_Date)
             optCombo.Enabled = False
         End If
-
-        ' From the date form the lower bound is the date passed in, set above.
-        If gb_FromDateForm = False Then MonthCalendar.MinDate = CDate(mDateTime.SystemDate())
 
         b_FormLoading = False
     End Sub

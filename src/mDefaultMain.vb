@@ -182,7 +182,7 @@ Module mDefaultMain
   Public Sub LoadProgramData()
 
     PROGRAM.Directory = Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\Jalveto-data\Countdown_2_0\"
-    PROGRAM.BackupDirectory = Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\Jalveto-data\Countdown_2_0\bu\"
+    PROGRAM.BackupDirectory = PROGRAM.Directory & "bu\"
     ' On the first run this falls back to today. SaveData stores it, so the date stays fixed after
     ' that.
     PROGRAM.InitialRun_Date = GetSetting(APP_NAME, SEC_NAME, "InitialRun_Date", Date.Today)
@@ -468,26 +468,6 @@ Module mDefaultMain
 
   Private Function DirectoryExists(ByVal Directoryname As String) As Boolean
     Return (System.IO.Directory.Exists(Directoryname))
-  End Function
-
-  Private Function OSLoginUserName() As String
-    Dim winident As String
-    Dim sBuf_Ed As String
-    Dim allow_v As Boolean
-    winident = System.Security.Principal.WindowsIdentity.GetCurrent.Name
-    Dim uname_length As Integer
-    Dim uname_counter As Integer
-    uname_length = Len(winident)
-
-    For uname_counter = 1 To uname_length
-      If allow_v = True Then
-        OSLoginUserName = OSLoginUserName & _
-          Mid$(winident, uname_counter, 1)
-      End If
-      If Mid$(winident, uname_counter, 1) = "\" Then
-        allow_v = True
-      End If
-    Next
   End Function
 
   Private Function RandomNumber(ByVal MinimumNo As Double, ByVal MaximumNo As Double) As Integer
