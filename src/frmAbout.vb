@@ -25,10 +25,7 @@ Public Class frmAbout
         Call mBrowser._Open("http://software.vendor.example/")
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause ties this to lblMailTo; the method name plays no part.
-    ''' </summary>
-    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblMailTo.LinkClicked
+    Private Sub lblMailTo_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblMailTo.LinkClicked
         Call mBrowser._Open("mailto:support@vendor.example")
     End Sub
 

@@ -34,7 +34,7 @@ Public Class frmAlarm_DayNotify
 
 #Region "Form Events"
 
-    Private Sub frmNewNotify_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmAlarm_DayNotify_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim i_Number As Integer = A_gi_AlarmNumber
 
         chkMonday.Checked = ScreenShot.SS_ALAD(i_Number).Monday
@@ -49,7 +49,7 @@ Public Class frmAlarm_DayNotify
     ''' <summary>
     ''' Runs on every close, however triggered, so the current boxes are always written back.
     ''' </summary>
-    Private Sub frmNewNotify_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+    Private Sub frmAlarm_DayNotify_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         ' Load and Closing each read the alarm index on their own; it must stay the same while the
         ' dialog is open, or the choices save to a different alarm than they came from.
         Dim i_Number As Integer = A_gi_AlarmNumber

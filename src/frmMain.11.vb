@@ -80,12 +80,12 @@ Partial Public Class frmMain
 
         'Main Form Postion
         If mGlobals.gb_CenterWindow = True Then
-            CenterPostion(Me)
+            CenterPosition(Me)
         Else
             ' A saved position that fails InBoundsWithScreen is replaced by centering, so the
             ' window does not open somewhere out of view.
             If InBoundsWithScreen(mGlobals.gi_ScreenPositionX, mGlobals.gi_ScreenPositionY) = False Then
-                CenterPostion(Me)
+                CenterPosition(Me)
             Else
                 'maintains the postion that the user last positioned the dialog on
                 Me.Location = New System.Drawing.Point(mGlobals.gi_ScreenPositionX, mGlobals.gi_ScreenPositionY)

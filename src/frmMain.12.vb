@@ -81,7 +81,7 @@ Partial Public Class frmMain
         Me.TopMost = gb_TopMost
 
         'This should override LastPosition setting if it selected center
-        If bLastPosition = bTrue And gb_CenterWindow = bTrue Then CenterPostion(Me)
+        If bLastPosition = bTrue And gb_CenterWindow = bTrue Then CenterPosition(Me)
         ' This only turns the screenshot timer on; choosing another mode does not turn it off
         ' here.
         If gi_ScreenShotData = ScreenShotS.Save60Seconds Then TimerScreenShot.Enabled = True

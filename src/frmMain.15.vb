@@ -499,7 +499,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Fills alarm 1's hour, minute and AM/PM fields from the current system time.
     ''' </summary>
-    Private Sub Label3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles A_lblSetGoOff_1.Click
+    Private Sub A_lblSetGoOff_1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles A_lblSetGoOff_1.Click
         A_txtHour_1.Text = SystemTime_Hour(False)
         A_txtMin_1.Text = SystemTime_Minute()
         A_cboAMPM_1.Text = SystemTime_AMPM("ampm")

@@ -88,7 +88,7 @@ Partial Public Class frmMain_Free
 		frm.Dispose()
 	End Sub
 	
-	Private Sub frmTimer_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+	Private Sub frmMain_Free_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         ' Resetting the size on every resize keeps the window fixed at 528 x 323.
         Me.Width = 528
         Me.Height = 323

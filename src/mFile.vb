@@ -31,8 +31,6 @@ Module mFile
   End Function
 
   Public Function Delete(ByVal Filename As String)
-    Dim fsobject As FileStream
-
     File.Delete(Filename)
   End Function
 

@@ -8,7 +8,7 @@ Module mScreen
     Function Height() As Integer
         Return System.Windows.Forms.Screen.PrimaryScreen.Bounds.Height
     End Function
-    Sub CenterPostion(ByVal oForm As Form)
+    Sub CenterPosition(ByVal oForm As Form)
         oForm.Location = New Point((Width() - oForm.Width) \ 2, (Height() - oForm.Height) \ 2)
     End Sub
     Function InBoundsWithScreen(ByVal X As Integer, ByVal Y As Integer) As Boolean
