@@ -35,6 +35,8 @@ Public Class frmDate_Date
             optCombo.Enabled = False
         End If
 
+        MonthCalendar.MinDate = CDate(mDateTime.SystemDate())
+
         b_FormLoading = False
     End Sub
 

@@ -86,7 +86,7 @@ Public Class ProfileTests
     Public Sub A_reminder_profile_is_saved_copied_into_the_reminder_and_deleted()
         Dim oSlot As ScreenShot.ScreenShotDateAlarmData = SS_DTAD(1)
         Dim sYear As String = CStr(Now.Year + 1)
-        Dim dMin As Date
+        Dim dStart, dMin As Date
         Using oForm As frmMain = OpenMain()
             Dim bWasQuick As Boolean = UseQuick(oForm, False)
             oForm.TabControl.SelectedTab = oForm.tabReminder
@@ -96,8 +96,9 @@ Public Class ProfileTests
                                       f.txtDate.Text = "Eye Doctor"
                                       f.cboYear.Text = sYear : f.cboMonth.Text = "March" : f.cboDay.Text = "15"
                                       f.txtHour.Text = "7" : f.txtMinute.Text = "45" : f.cboAMPM.Text = "pm"
-                                      ' The calendar opens at the date chosen, its lower bound.
+                                      ' The calendar opens at the date chosen; any day from today on can be picked.
                                       WhenShown(Of frmDate_Date)(Sub(d)
+                                                                     dStart = d.MonthCalendar.SelectionStart
                                                                      dMin = d.MonthCalendar.MinDate
                                                                      ClickLink(d.lblChange)
                                                                  End Sub)
@@ -106,7 +107,7 @@ Public Class ProfileTests
                                       ClickLink(f.lblChange)
                                   End Sub)
             ClickLink(oForm.R_lblReminder_1)
-            Assert.Equal(New Date(CInt(sYear), 3, 15), dMin)
+            Assert.Equal({New Date(CInt(sYear), 3, 15), Today}, {dStart, dMin})
             Assert.Equal({"Eye Doctor", "Date: 3/15/" & sYear, "Time: 7:45 pm"}, {oForm.R_lblReminder_1.Text, oForm.R_lblDate_1.Text, oForm.R_lblTime_1.Text})
             DateAlarm.LoadData()
             Assert.True(DateAlarm.RecordExists("Eye Doctor") > -1)
